@@ -72,10 +72,8 @@ Friend Class frmgwiu
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
-            ' If the ProgID is not registered, gwType is Nothing and CreateInstance throws, which
-            ' lands in the Catch below.
-            Dim gwType As System.Type = System.Type.GetTypeFromProgID("NovellGroupWareAdmin")
-            gSystem = CType(System.Activator.CreateInstance(gwType), AdminTypeLibrary.System)
+            ' If the ProgID is not registered, CreateObject throws, which lands in the Catch below.
+            gSystem = CType(CreateObject("NovellGroupWareAdmin"), AdminTypeLibrary.System)
 
             gSystem.Connect(DomainPath.Text)
 
@@ -102,6 +100,128 @@ Friend Class frmgwiu
 	Public Sub Import_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Import.Click
 		ImportBtn_Click(ImportBtn, New System.EventArgs())
 	End Sub
+
+    ''' <summary>
+    ''' Creates an account for each loaded line in the connected domain, by the User ID Creation
+    ''' choice. A record in error is counted, listed and logged, and the import goes on.
+    ''' </summary>
+    Private Sub ImportBtn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim objWriter As System.IO.StreamWriter = Nothing
+        Dim gUser As Object
+        Dim strFields() As String
+        Dim strValue, strExpDate As String
+        Dim ErrCnt, i, j As Integer
+
+        If Not blnConnectFlag Then
+            MsgBox("Connect to a Domain first!", , "Import")
+            Exit Sub
+        End If
+        If Not blnLoadDataFlag Then
+            MsgBox("Load Data first!", , "Import")
+            Exit Sub
+        End If
+
+        Try
+            System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
+            If LogCheckBox1.Checked Then objWriter = New System.IO.StreamWriter(LogFile.Text)
+
+            ' The main window stays disabled until ImportForm's Ok enables it again.
+            Me.Enabled = False
+            ImportForm.DefInstance.Show()
+            ItemCnt = 0
+
+            ReDim UserData(UserData1.Count - 1)
+            For i = 0 To UserData1.Count - 1
+                Try
+                    ' Cells follow the header's FieldOrder; cells missing at the end of a line
+                    ' stay empty.
+                    strFields = Split(CStr(UserData1(i)), ",")
+                    strExpDate = ""
+                    For j = 0 To FieldOrder.Count - 1
+                        strValue = ""
+                        If j <= UBound(strFields) Then strValue = strFields(j)
+                        Select Case CStr(FieldOrder(j))
+                            Case "Surname"
+                                UserData(i).LName = strValue
+                            Case "GivenName"
+                                UserData(i).GName = strValue
+                            Case "NetID"
+                                UserData(i).DN = strValue
+                            Case "Domain"
+                                UserData(i).SelectedDO = strValue
+                            Case "PO"
+                                UserData(i).SelectedPO = strValue
+                            Case "AccountID"
+                                UserData(i).ObjID = strValue
+                            Case "Department"
+                                UserData(i).Dept = strValue
+                            Case "Visibility"
+                                UserData(i).Visibility = strValue
+                            Case "Password"
+                                UserData(i).Password = strValue
+                            Case "PhoneNumber"
+                                UserData(i).PhoneNumber = strValue
+                            Case "FaxNumber"
+                                UserData(i).FaxNumber = strValue
+                            Case "MailboxID"
+                                UserData(i).FID = strValue
+                            Case "PrefEmailID"
+                                UserData(i).PrefEmailID = strValue
+                            Case "LDAPAuthentication"
+                                UserData(i).LDAPAuthentication = strValue
+                            Case "MailboxExpDate"
+                                strExpDate = strValue
+                        End Select
+                    Next
+
+                    ItemCnt = ItemCnt + 1
+                    ImportForm.DefInstance.lblCountBox.Text = CStr(ItemCnt)
+                    ImportForm.DefInstance.lblUserBox.Text = UserData(i).ObjID
+                    ImportForm.DefInstance.Refresh()
+
+                    ' An empty cell leaves the date unset, so UserCommit skips it.
+                    If strExpDate <> "" Then
+                        UserData(i).MailboxExpDate = CDate(strExpDate)
+                        If UserData(i).MailboxExpDate < MinExpDate Or UserData(i).MailboxExpDate > MaxExpDate Then
+                            Throw New Exception("Error: MailboxExpDate out of range!")
+                        End If
+                    End If
+
+                    If UniqueCheckBox1.Checked Or UniqueCheckBox2.Checked Then
+                        For Each gUser In gDomain.Users
+                            If UniqueCheckBox1.Checked And UCase(gUser.Name) = UCase(UserData(i).ObjID) Then
+                                Throw New Exception("Error: Account ID already exists!")
+                            End If
+                            If UniqueCheckBox2.Checked And UCase(gUser.GivenName) = UCase(UserData(i).GName) And UCase(gUser.Surname) = UCase(UserData(i).LName) Then
+                                Throw New Exception("Error: First and Last Name already exist!")
+                            End If
+                        Next
+                    End If
+
+                    With UserData(i)
+                        If optGWOnly.Checked Then
+                            gUser = gDomain.Users.AddExistingUser(.ObjID, .DN, .Password, .SelectedPO, .SelectedDO, .FID)
+                        ElseIf OptGWExtEnt.Checked Then
+                            gUser = gDomain.Users.AddExternalEntity(.ObjID, .LName, .DN, .DN, .Password, .SelectedPO, .SelectedDO, .FID)
+                        Else
+                            gUser = gDomain.Users.Add(.ObjID, .LName, .DN, .Password, .SelectedPO, .SelectedDO, .FID)
+                        End If
+                    End With
+                    UserCommit(gUser, ErrCnt, objWriter, UserData(i))
+                Catch ex As Exception
+                    ReportError(ErrCnt, objWriter, UserData(i).ObjID, ex.Message, "Error on Import - ")
+                End Try
+            Next
+
+            If LogCheckBox1.Checked Then objWriter.Close()
+            ImportForm.DefInstance.OkBtn.Enabled = True
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        System.Windows.Forms.Cursor.Current = Cursors.Default
+    End Sub
 	
 	
     ''' <summary>
@@ -142,21 +262,28 @@ Friend Class frmgwiu
         Try
             gUser.Commit()
         Catch ex As System.Exception
-            ' With Ignore Errors checked, failures still go to the error list and the log; only
-            ' the dialog is skipped.
-            If Not ErrCheckBox1.Checked Then
-                System.Windows.Forms.MessageBox.Show(ex.Message, "Error on Commit - " & newRecord.ObjID, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
-
-            ErrCnt = ErrCnt + 1
-            ImportForm.DefInstance.lblErrorBox.Text = CStr(ErrCnt)
-            ImportForm.DefInstance.ErrListBox1.Items.Add(CStr(newRecord.ObjID & " - " & ex.Message))
-            If LogCheckBox1.Checked Then objWriter.WriteLine(CStr(newRecord.ObjID & " - " & ex.Message))
-            ' Showing a message box can reset the cursor, so the wait cursor is set again for the
-            ' rest of the import.
-            System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
+            ReportError(ErrCnt, objWriter, newRecord.ObjID, ex.Message, "Error on Commit - ")
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Counts a failed record, lists it in ImportForm and logs it when logging is checked.
+    ''' </summary>
+    Private Sub ReportError(ByRef ErrCnt As Integer, ByVal objWriter As System.IO.StreamWriter, ByVal ObjID As String, ByVal Message As String, ByVal Caption As String)
+        ' With Ignore Errors checked, failures still go to the error list and the log; only
+        ' the dialog is skipped.
+        If Not ErrCheckBox1.Checked Then
+            System.Windows.Forms.MessageBox.Show(Message, Caption & ObjID, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
+        ErrCnt = ErrCnt + 1
+        ImportForm.DefInstance.lblErrorBox.Text = CStr(ErrCnt)
+        ImportForm.DefInstance.ErrListBox1.Items.Add(CStr(ObjID & " - " & Message))
+        If LogCheckBox1.Checked Then objWriter.WriteLine(CStr(ObjID & " - " & Message))
+        ' Showing a message box can reset the cursor, so the wait cursor is set again for the
+        ' rest of the import.
+        System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
     End Sub
 
     Private Sub LoadBtn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoadBtn.Click
