@@ -363,7 +363,7 @@ Friend Class frmgwiu
                             Case "mailboxexpdate"
                                 FieldOrder.Add("MailboxExpDate")
                             Case Else
-                                ' The Catch below only shows the message, so the reader is closed
+                                ' The Catch below does not close the reader, so it is closed
                                 ' before each Throw to avoid leaving the file open.
                                 srFILE.Close()
                                 Throw New Exception("Error: Invalid Field Name on First Line of Data File!")
@@ -403,15 +403,14 @@ Friend Class frmgwiu
 
             srFILE.Close()
 
+            SaveSetting("GWIU", "Startup", "ImportFile", Text2.Text)
+            blnLoadDataFlag = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            blnLoadDataFlag = False
         End Try
 
-        SaveSetting("GWIU", "Startup", "ImportFile", Text2.Text)
-
         System.Windows.Forms.Cursor.Current = Cursors.Default
-
-        blnLoadDataFlag = True
     End Sub
 
     Public Sub LoadData_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoadData.Popup

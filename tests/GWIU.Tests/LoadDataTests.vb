@@ -21,10 +21,15 @@ Public Class LoadDataTests
     <InlineData("Surname", "MUST Contain Valid Field List")>
     Sub LoadDataRejectsABadHeader(ByVal Header As String, ByVal Message As String)
         Dim frm As frmgwiu = ShowMainForm()
+        Assert.Empty(LoadFile(frm, "Surname,NetID,Domain,PO,AccountID" & vbCrLf & "Smith,jsmith,DOM,PO1,jsmith" & vbCrLf))
+        Dim strGoodFile As String = frm.Text2.Text
         Dim texts As List(Of String) = LoadFile(frm, Header & vbCrLf & "Smith,jsmith,DOM,PO1,jsmith" & vbCrLf)
         Assert.Single(texts)
         Assert.Contains(Message, texts(0))
         Assert.Empty(frm.List1.Items)
+        ' A failed load leaves nothing to import, and keeps the last good file as the saved one.
+        Assert.False(blnLoadDataFlag)
+        Assert.Equal(strGoodFile, GetSetting("GWIU", "Startup", "ImportFile"))
         frm.Close()
     End Sub
 End Class
