@@ -538,7 +538,7 @@ Friend Class frmgwiu
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogCheckBox1.CheckedChanged
+    Private Sub LogCheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogCheckBox1.CheckedChanged
 
     End Sub
 
@@ -546,7 +546,7 @@ Friend Class frmgwiu
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrCheckBox1.CheckedChanged
+    Private Sub ErrCheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrCheckBox1.CheckedChanged
 
     End Sub
 
@@ -581,11 +581,11 @@ Friend Class frmgwiu
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UniqueCheckBox1.CheckedChanged
+    Private Sub UniqueCheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UniqueCheckBox1.CheckedChanged
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UniqueCheckBox2.CheckedChanged
+    Private Sub UniqueCheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UniqueCheckBox2.CheckedChanged
 
     End Sub
 End Class
