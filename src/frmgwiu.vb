@@ -279,22 +279,20 @@ Friend Class frmgwiu
 
         ErrCnt = ErrCnt + 1
         ImportForm.DefInstance.lblErrorBox.Text = CStr(ErrCnt)
-        ImportForm.DefInstance.ErrListBox1.Items.Add(CStr(ObjID & " - " & Message))
-        If LogCheckBox1.Checked Then objWriter.WriteLine(CStr(ObjID & " - " & Message))
+        ImportForm.DefInstance.ErrListBox1.Items.Add(ObjID & " - " & Message)
+        If LogCheckBox1.Checked Then objWriter.WriteLine(ObjID & " - " & Message)
         ' Showing a message box can reset the cursor, so the wait cursor is set again for the
         ' rest of the import.
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
     End Sub
 
     Private Sub LoadBtn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoadBtn.Click
-        Dim FilePermission As New System.Security.Permissions.FileIOPermission(Security.Permissions.PermissionState.None)
 
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
         Dim strName As String
         Dim intPos As Integer
         Dim boolSkipComma As Boolean
-        Dim ObjName As String = ""
         ItemCnt = 0
 
 
